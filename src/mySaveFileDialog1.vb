@@ -20,7 +20,7 @@ Public Class mySaveFileDialog1
 
 
         '1つ上
-        n = InStrRev(tempDir.TrimEnd("\"c), "\")
+        n = InStrRev(tempDir.TrimEnd(IO.Path.DirectorySeparatorChar), IO.Path.DirectorySeparatorChar)
         ' Example: "C:\a\b\" trims to "C:\a\b", n = 5, giving "C:\a\". A root such as "C:\" has no
         ' other "\", so n = 0 and the folder stays.
         If n > 0 Then tempDir = Strings.Left(tempDir, n)
