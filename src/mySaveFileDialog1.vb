@@ -66,8 +66,8 @@ Public Class mySaveFileDialog1
 
     Private Sub btn_Dir_manual_Click(sender As System.Object, e As System.EventArgs) Handles btn_Dri_manual.Click
 
-        ' The typed path is used as it stands; GetFiles throws if that folder does not exist.
-        tempDir = TextBox_Dir.Text
+        ' A typed folder that does not exist is not taken: the folder stays and is shown again.
+        If My.Computer.FileSystem.DirectoryExists(TextBox_Dir.Text) Then tempDir = TextBox_Dir.Text
 
         List_hyouji(tempDir)
 
@@ -142,7 +142,7 @@ Public Class mySaveFileDialog1
     End Sub
 
     Private Sub btn_cancel_Click(sender As System.Object, e As System.EventArgs) Handles btn_cancel.Click
-        End
+        Me.Close()
 
 
     End Sub

@@ -55,7 +55,7 @@ Public Class SaveDialogTests
     End Sub
 
     <Fact>
-    Public Sub TypedPathIsListedAndUpStaysAtRoot()
+    Public Sub TypedPathIsListedUnlessMissingAndUpStaysAtRoot()
         Dim top = Path.GetPathRoot(root)
         Dim seen = ListingAfter(Function(d)
                                     d.TextBox_Dir.Text = root
@@ -65,9 +65,14 @@ Public Class SaveDialogTests
                                     d.TextBox_Dir.Text = top
                                     Return d.btn_Dri_manual
                                 End Function,
-                                Function(d) d.btn_ue)
+                                Function(d) d.btn_ue,
+                                Function(d)
+                                    d.TextBox_Dir.Text = Path.Combine(root, "missing")
+                                    Return d.btn_Dri_manual
+                                End Function)
         Assert.Equal(root & ": r.txt", seen(1))
         Assert.Equal(seen(2), seen(3))
+        Assert.Equal(seen(3), seen(4))
         Assert.StartsWith(top & ":", seen(3))
     End Sub
 
@@ -100,16 +105,15 @@ Public Class SaveDialogTests
     End Sub
 
     <Fact>
-    Public Sub CancelEndsProgram()
-        ' End exits the whole process, so Main below presses キャンセル in a child process.
-        Dim child = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(SaveDialogTests).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False})
-        Assert.True(child.WaitForExit(60000))
-        Assert.Equal(0, child.ExitCode)
-    End Sub
-
-    Public Shared Sub Main()
-        OpenFromEditor(Sub(d) d.btn_cancel.PerformClick())
-        Environment.Exit(1)
+    Public Sub CancelClosesDialogAndKeepsEditorText()
+        Program.Forms.Form1.TextBox1.Text = "unsaved"
+        Dim closed As Boolean
+        OpenFromEditor(Sub(d)
+                           d.btn_cancel.PerformClick()
+                           closed = Not d.Visible
+                       End Sub)
+        Assert.True(closed)
+        Assert.Equal("unsaved", Program.Forms.Form1.TextBox1.Text)
     End Sub
 
 End Class
