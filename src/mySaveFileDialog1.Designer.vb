@@ -35,7 +35,7 @@ Partial Class mySaveFileDialog1
         Me.TextBox1_file_name = New System.Windows.Forms.TextBox()
         Me.btn_save = New System.Windows.Forms.Button()
         Me.btn_cancel = New System.Windows.Forms.Button()
-        Me.btn_Dri_manual = New System.Windows.Forms.Button()
+        Me.btn_Dir_manual = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'btn_ue
@@ -163,21 +163,21 @@ Partial Class mySaveFileDialog1
         Me.btn_cancel.Text = "キャンセル"
         Me.btn_cancel.UseVisualStyleBackColor = True
         '
-        'btn_Dri_manual
+        'btn_Dir_manual
         '
-        Me.btn_Dri_manual.Location = New System.Drawing.Point(309, 85)
-        Me.btn_Dri_manual.Name = "btn_Dri_manual"
-        Me.btn_Dri_manual.Size = New System.Drawing.Size(276, 20)
-        Me.btn_Dri_manual.TabIndex = 13
-        Me.btn_Dri_manual.Text = "パスの手動設定 （保存する場所に入力してから押す）"
-        Me.btn_Dri_manual.UseVisualStyleBackColor = True
+        Me.btn_Dir_manual.Location = New System.Drawing.Point(309, 85)
+        Me.btn_Dir_manual.Name = "btn_Dir_manual"
+        Me.btn_Dir_manual.Size = New System.Drawing.Size(276, 20)
+        Me.btn_Dir_manual.TabIndex = 13
+        Me.btn_Dir_manual.Text = "パスの手動設定 （保存する場所に入力してから押す）"
+        Me.btn_Dir_manual.UseVisualStyleBackColor = True
         '
         'mySaveFileDialog1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(602, 428)
-        Me.Controls.Add(Me.btn_Dri_manual)
+        Me.Controls.Add(Me.btn_Dir_manual)
         Me.Controls.Add(Me.btn_cancel)
         Me.Controls.Add(Me.btn_save)
         Me.Controls.Add(Me.TextBox1_file_name)
@@ -210,5 +210,5 @@ Partial Class mySaveFileDialog1
     Friend WithEvents TextBox1_file_name As System.Windows.Forms.TextBox
     Friend WithEvents btn_save As System.Windows.Forms.Button
     Friend WithEvents btn_cancel As System.Windows.Forms.Button
-    Friend WithEvents btn_Dri_manual As System.Windows.Forms.Button
+    Friend WithEvents btn_Dir_manual As System.Windows.Forms.Button
 End Class

@@ -64,7 +64,7 @@ Public Class mySaveFileDialog1
 
     'ファイルパスは手動設定にしてみる
 
-    Private Sub btn_Dir_manual_Click(sender As System.Object, e As System.EventArgs) Handles btn_Dri_manual.Click
+    Private Sub btn_Dir_manual_Click(sender As System.Object, e As System.EventArgs) Handles btn_Dir_manual.Click
 
         ' A typed folder that does not exist is not taken: the folder stays and is shown again.
         If My.Computer.FileSystem.DirectoryExists(TextBox_Dir.Text) Then tempDir = TextBox_Dir.Text

@@ -59,16 +59,16 @@ Public Class SaveDialogTests
         Dim top = Path.GetPathRoot(root)
         Dim seen = ListingAfter(Function(d)
                                     d.TextBox_Dir.Text = root
-                                    Return d.btn_Dri_manual
+                                    Return d.btn_Dir_manual
                                 End Function,
                                 Function(d)
                                     d.TextBox_Dir.Text = top
-                                    Return d.btn_Dri_manual
+                                    Return d.btn_Dir_manual
                                 End Function,
                                 Function(d) d.btn_ue,
                                 Function(d)
                                     d.TextBox_Dir.Text = Path.Combine(root, "missing")
-                                    Return d.btn_Dri_manual
+                                    Return d.btn_Dir_manual
                                 End Function)
         Assert.Equal(root & ": r.txt", seen(1))
         Assert.Equal(seen(2), seen(3))
